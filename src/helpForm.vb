@@ -27,6 +27,7 @@ Public Class helpForm
         ' "How to use:" and "Stopwatch" both map to Stopwatch.rtf, so the first page matches the
         ' initially selected node.
         Dim layoutFile As String = Path.Combine(Application.StartupPath, "Help Files", "Stopwatch.rtf")
+        Me.IsNavigationButtonClicked = True
         Me.helpTreeView.SelectedNode = Me.helpTreeView.Nodes(0)
         Me.helpRichTextBox.LoadFile(layoutFile)
 

@@ -22,9 +22,16 @@ Public Class timepieceForm
             timepieceTabControl.SelectedTab = timepieceTabControl.TabPages(2)
         End If
 
+        ' Under Mono a click on a spinner's arrows reaches only its inner controls.
+        For Each spinner As NumericUpDown In New NumericUpDown() {countdownSecondsNumericUpDown, countdownMinutesNumericUpDown, countdownHoursNumericUpDown}
+            For Each child As Control In spinner.Controls
+                AddHandler child.Click, AddressOf Enable_Or_Disable_Countdown_StartStopButton
+            Next
+        Next
+
         ' The alarm check compares this text directly with alarmTimeLabel, so both must use the
         ' same layout. Snooze also reads the minutes from characters 4 and 5 of it.
-        currentTimeLabel.Text = Microsoft.VisualBasic.Right(TimeOfDay.ToString, 11)
+        currentTimeLabel.Text = TimeOfDay.ToString("hh:mm:ss tt", Globalization.CultureInfo.InvariantCulture)
         ' The designer gives this label the Control colour, and this line sets black.
         alarmTimeLabel.ForeColor = Color.Black
         alarmTimer.Start()
@@ -272,7 +279,7 @@ Public Class timepieceForm
         Dim localCurrentTimeLabel = currentTimeLabel.Text
 
         'Updates the time
-        currentTimeLabel.Text = Microsoft.VisualBasic.Right(TimeOfDay.ToString, 11)
+        currentTimeLabel.Text = TimeOfDay.ToString("hh:mm:ss tt", Globalization.CultureInfo.InvariantCulture)
 
         'Checks if the alarm is set and if the current time matched the time set by the alarm
         If IsAlarmSet AndAlso localAlarmTime = localCurrentTimeLabel Then
@@ -348,8 +355,7 @@ Public Class timepieceForm
     Private Sub Snooze() Handles alarmSnoozeButton.Click
         Dim snoozeTime As Integer = Convert.ToInt32(settingsForm.snoozeTimeNumericUpDown.Value)
 
-        ' Characters 4 and 5 are the minutes only when the hour takes two characters, as in
-        ' "07:55:12 AM".
+        ' Characters 4 and 5 are the minutes, as in "07:55:12 AM".
         Dim minutes = CInt(Microsoft.VisualBasic.Mid(currentTimeLabel.Text, 4, 2))
 
         'Updates the alarm time by increasing it by a number of minutes which is the number of minutes for the snooze

@@ -39,6 +39,7 @@ Public Class SettingsFormTests
     <Fact>
     Public Sub Settings_left_at_their_defaults_hold_them_through_a_save_and_a_reload()
         Dim first As New Global.Timepiece.My.MySettings
+        first.snoozeTime = first.snoozeTime
         first.Save()
         Dim localData As New DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
         localData.GetFiles("user.config", SearchOption.AllDirectories).OrderBy(Function(config) config.LastWriteTimeUtc).Last().Delete()

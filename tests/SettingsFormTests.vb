@@ -38,11 +38,14 @@ Public Class SettingsFormTests
 
     <Fact>
     Public Sub Settings_left_at_their_defaults_hold_them_through_a_save_and_a_reload()
+        ' The test's own user.config is the one file that its first save writes: deleting it starts from the defaults.
+        Dim localData As New DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
+        localData.Create()
+        Dim earlier = localData.GetFiles("user.config", SearchOption.AllDirectories).Select(Function(config) config.FullName & config.LastWriteTimeUtc.Ticks).ToList()
         Dim first As New Global.Timepiece.My.MySettings
         first.snoozeTime = first.snoozeTime
         first.Save()
-        Dim localData As New DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
-        localData.GetFiles("user.config", SearchOption.AllDirectories).OrderBy(Function(config) config.LastWriteTimeUtc).Last().Delete()
+        localData.GetFiles("user.config", SearchOption.AllDirectories).Single(Function(config) Not earlier.Contains(config.FullName & config.LastWriteTimeUtc.Ticks)).Delete()
 
         Dim saved As New Global.Timepiece.My.MySettings
         saved.snoozeTime = 7

@@ -135,8 +135,10 @@ Public Class helpForm
             'highlights the node directed to by the navigation buttons.
             If Me.sequence(Me.sequenceIndex) = node.Name Then
                 ' Setting SelectedNode raises AfterSelect, which loads the file. The flag set
-                ' above keeps that selection out of the history.
+                ' above keeps that selection out of the history. A node that is already selected
+                ' raises no AfterSelect, so the flag is cleared here too.
                 Me.helpTreeView.SelectedNode = node
+                Me.IsNavigationButtonClicked = False
                 Exit Sub
             End If
 
@@ -149,6 +151,7 @@ Public Class helpForm
                     ' Only top-level nodes and their direct children are searched. A node nested
                     ' deeper is never reselected.
                     Me.helpTreeView.SelectedNode = subNode
+                    Me.IsNavigationButtonClicked = False
                     Exit Sub
                 End If
             Next
@@ -205,6 +208,7 @@ Public Class helpForm
             .StartInfo.Verb = "Print"
             ' Start the process.
             .Start()
+            .Dispose()
         End With
     End Sub
 

@@ -61,7 +61,8 @@ Public Class timepieceForm
     ''' <summary>
     ''' These counters are shared by the stopwatch and countdown tick handlers. Each handler skips
     ''' beeping while the other timer runs, so only one of them advances the counters in a given
-    ''' second. Starting at 1 and resetting to 1 at 60 means a beep on every 60th qualifying tick.
+    ''' second. Starting at 1 and resetting to 1 at 60 means a beep on every 60th qualifying tick, or
+    ''' for the hourly beep a minute counted on every 60th tick and a beep on every 60th minute.
     ''' </summary>
     Dim elapsedSeconds As Integer = 1
     Dim elapsedMinutes As Integer = 1
@@ -107,10 +108,14 @@ Public Class timepieceForm
         'Checks if the check box beep is checked and if it is, checks which beep interval is checked and handles it accordingly
         If My.Settings.beep = True AndAlso countdownTimer.Enabled = False AndAlso WindowsMediaPlayer.playState <> WMPPlayState.wmppsPlaying Then
             If My.Settings.hourBeepInterval = True Then
-                If elapsedMinutes = 60 Then
+                If elapsedSeconds < 60 Then
+                    elapsedSeconds = elapsedSeconds + 1
+                ElseIf elapsedMinutes = 60 Then
                     Console.Beep(2000, 20)
                     elapsedMinutes = 1
+                    elapsedSeconds = 1
                 Else : elapsedMinutes = elapsedMinutes + 1
+                    elapsedSeconds = 1
                 End If
             ElseIf My.Settings.minuteBeepInterval = True Then
                 If elapsedSeconds = 60 Then
@@ -203,6 +208,10 @@ Public Class timepieceForm
                         End If
                         Play_Sound(My.Settings.setSelectedCountdownSound, "Countdown Timer", My.Settings.IsRepeatCountdownSound)
                         countdownDismissButton.Enabled = True
+                    Else
+                        countdownSecondsNumericUpDown.Visible = True
+                        countdownMinutesNumericUpDown.Visible = True
+                        countdownHoursNumericUpDown.Visible = True
                     End If
                 End If
             End If
@@ -211,10 +220,14 @@ Public Class timepieceForm
         'Checks if the check box beep is checked and if it is, checks which beep interval is checked and handles it accordingly
         If My.Settings.beep = True AndAlso stopwatchTimer.Enabled = False AndAlso WindowsMediaPlayer.playState <> WMPPlayState.wmppsPlaying Then
             If My.Settings.hourBeepInterval = True Then
-                If elapsedMinutes = 60 Then
+                If elapsedSeconds < 60 Then
+                    elapsedSeconds = elapsedSeconds + 1
+                ElseIf elapsedMinutes = 60 Then
                     Console.Beep(2000, 20)
                     elapsedMinutes = 1
+                    elapsedSeconds = 1
                 Else : elapsedMinutes = elapsedMinutes + 1
+                    elapsedSeconds = 1
                 End If
             ElseIf My.Settings.minuteBeepInterval = True Then
                 If elapsedSeconds = 60 Then

@@ -9,11 +9,13 @@ Public Class SettingsFormTests
         Global.Timepiece.My.MyProject.Forms.settingsForm.countdownAlarmCheckBox.Checked = False
         Using form As New timepieceForm
             form.Show()
+            form.timepieceTabControl.SelectedIndex = 1
             form.countdownTimer.Start()
             Tick(form.countdownTimer)
             Assert.False(form.countdownTimer.Enabled)
             Assert.NotEqual(WMPPlayState.wmppsPlaying, form.WindowsMediaPlayer.playState)
             Assert.False(form.countdownDismissButton.Enabled)
+            Assert.True(form.countdownSecondsNumericUpDown.Visible)
         End Using
         Global.Timepiece.My.MyProject.Forms.settingsForm.countdownAlarmCheckBox.Checked = True
     End Sub

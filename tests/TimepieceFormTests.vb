@@ -59,6 +59,27 @@ Public Class TimepieceFormTests
     End Sub
 
     <Fact>
+    Public Sub The_hourly_beep_counts_a_minute_in_sixty_ticks_of_either_timer()
+        Settings.beep = True
+        Settings.hourBeepInterval = True
+        Dim minutesCounted = GetType(timepieceForm).GetField("elapsedMinutes", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Using form = ShownForm()
+            form.countdownHoursNumericUpDown.Value = 1
+            For Each timer In {form.stopwatchTimer, form.countdownTimer}
+                timer.Start()
+                For ticks As Integer = 1 To 3600
+                    Tick(timer)
+                    If ticks = 60 Then Assert.Equal(2, CInt(minutesCounted.GetValue(form)))
+                Next
+                Assert.Equal(1, CInt(minutesCounted.GetValue(form)))
+                timer.Stop()
+            Next
+        End Using
+        Settings.beep = False
+        Settings.hourBeepInterval = False
+    End Sub
+
+    <Fact>
     Public Sub A_click_on_a_countdown_spinner_arrow_enables_Start_and_Reset_for_a_nonzero_duration()
         Using form = ShownForm()
             form.countdownSecondsNumericUpDown.Value = 3

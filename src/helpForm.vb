@@ -26,10 +26,10 @@ Public Class helpForm
     Private Sub helpForm_Load() Handles Me.Load
         ' "How to use:" and "Stopwatch" both map to Stopwatch.rtf, so the first page matches the
         ' initially selected node.
-        Dim layoutFile As String = Path.Combine(Application.StartupPath, "Help Files", "Stopwatch.rtf")
+        Dim helpFile As String = Path.Combine(Application.StartupPath, "Help Files", "Stopwatch.rtf")
         Me.IsNavigationButtonClicked = True
         Me.helpTreeView.SelectedNode = Me.helpTreeView.Nodes(0)
-        Me.helpRichTextBox.LoadFile(layoutFile)
+        Me.helpRichTextBox.LoadFile(helpFile)
 
         'To keep track of the navigation of the help file.
         'This array will keep the name of the nodes.
@@ -40,8 +40,8 @@ Public Class helpForm
     ''' This method select the help file associated with a node and loads it
     ''' into the RTF text box.
     ''' </summary>
-    Private Sub helpTreeView_SelectedIndexChanged() Handles helpTreeView.AfterSelect
-        Dim layoutFile As String = Path.Combine(Application.StartupPath, "Help Files")
+    Private Sub helpTreeView_AfterSelect() Handles helpTreeView.AfterSelect
+        Dim helpFile As String = Path.Combine(Application.StartupPath, "Help Files")
         Dim selectedNode As String
 
         'When the form is loaded, this function loads the Stopwatch.rtf file.
@@ -67,31 +67,31 @@ Public Class helpForm
         ' Name is matched, not Text. Every node Name needs a case here and in Print_Help_Topic.
         selectedNode = Me.helpTreeView.SelectedNode.Name
 
-        ' No Case Else. An unlisted name leaves layoutFile as the folder path.
+        ' No Case Else. An unlisted name leaves helpFile as the folder path.
         Select Case selectedNode
             Case "How to use:", "Stopwatch"
-                layoutFile = Path.Combine(layoutFile, "Stopwatch.rtf")
+                helpFile = Path.Combine(helpFile, "Stopwatch.rtf")
 
             Case "Countdown Timer"
-                layoutFile = Path.Combine(layoutFile, "Countdown Timer.rtf")
+                helpFile = Path.Combine(helpFile, "Countdown Timer.rtf")
 
             Case "Alarm Clock"
-                layoutFile = Path.Combine(layoutFile, "Alarm Clock.rtf")
+                helpFile = Path.Combine(helpFile, "Alarm Clock.rtf")
 
             Case "Online Help"
-                layoutFile = Path.Combine(layoutFile, "Online Help.rtf")
+                helpFile = Path.Combine(helpFile, "Online Help.rtf")
 
             Case "Source Code"
-                layoutFile = Path.Combine(layoutFile, "Source Code.rtf")
+                helpFile = Path.Combine(helpFile, "Source Code.rtf")
 
             Case "Licence"
-                layoutFile = Path.Combine(layoutFile, "Licence.rtf")
+                helpFile = Path.Combine(helpFile, "Licence.rtf")
 
             Case "Latest Version"
-                layoutFile = Path.Combine(layoutFile, "Latest Version.rtf")
+                helpFile = Path.Combine(helpFile, "Latest Version.rtf")
         End Select
 
-        Me.helpRichTextBox.LoadFile(layoutFile)
+        Me.helpRichTextBox.LoadFile(helpFile)
     End Sub
 
     ''' <summary>

@@ -289,13 +289,13 @@ Public Class timepieceForm
         ' the time shown during the previous tick. The comparison is a plain string match, so the
         ' clock text and the alarm text must use the same layout.
         Dim localAlarmTime = alarmTimeLabel.Text
-        Dim localCurrentTimeLabel = currentTimeLabel.Text
+        Dim localCurrentTime = currentTimeLabel.Text
 
         'Updates the time
         currentTimeLabel.Text = TimeOfDay.ToString("hh:mm:ss tt", Globalization.CultureInfo.InvariantCulture)
 
         'Checks if the alarm is set and if the current time matched the time set by the alarm
-        If IsAlarmSet AndAlso localAlarmTime = localCurrentTimeLabel Then
+        If IsAlarmSet AndAlso localAlarmTime = localCurrentTime Then
             Play_Sound(My.Settings.setSelectedAlarmClockSound, "Alarm Clock", My.Settings.IsRepeatAlarmSound)
             alarmDismissButton.Enabled = True
             alarmSnoozeButton.Enabled = True
